@@ -20,10 +20,7 @@ Public Class Dlg_NewPass
             MsgBox("ERREUR N° 101 : Erreur d'écriture du mot de passe...")
         Else
             ' Blocks defining a second password from the main window.
-            Form1.DéfinirMotDePasseToolStripMenuItem.Enabled = False
-            Form1.LbLInfoMDP.Text = "Il s'agit du mot de passe défini lors de la première utilisation."
-            Form1.LbLInfoMDP.ForeColor = System.Drawing.SystemColors.ControlText
-            Form1.TxTmdpIA.Enabled = True
+            Form1.MotDePasseDefini()
             MsgBox("Le mot de passe a bien été enregistré.")
         End If
 
