@@ -11,14 +11,10 @@ Public Class MotDePasseTests
         Formulaires.Dlg_NewPass = Nothing
     End Sub
 
-    ' Appelle action en fermant chaque boîte de message ouverte pendant l'appel.
-    Private Shared Sub FermerLesMessages(ByVal action As Action)
+    ' Appelle action en répétant tick pendant l'appel (boîtes modales comprises).
+    Private Shared Sub Pendant(ByVal action As Action, ByVal tick As Action)
         Dim minuterie As New Timer With {.Interval = 50}
-        AddHandler minuterie.Tick, Sub()
-                                       For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                           If f.GetType().Name = "MessageBoxForm" Then f.Close()
-                                       Next
-                                   End Sub
+        AddHandler minuterie.Tick, Sub() tick()
         minuterie.Start()
         action()
         minuterie.Dispose()
@@ -28,7 +24,12 @@ Public Class MotDePasseTests
         Dim dlg As New Dlg_NewPass()
         dlg.TxTmdp1.Text = mdp1
         dlg.TxTmdp2.Text = mdp2
-        FermerLesMessages(Sub() dlg.OK_Button_Click(Nothing, EventArgs.Empty))
+        Pendant(Sub() dlg.OK_Button_Click(Nothing, EventArgs.Empty),
+                Sub()
+                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                        If f.GetType().Name = "MessageBoxForm" Then f.Close()
+                    Next
+                End Sub)
         Return dlg
     End Function
 
@@ -82,13 +83,8 @@ Public Class MotDePasseTests
     <Fact>
     Public Sub Annuler_DepuisLeMenu_NEcritRien()
         Formulaires.Form1.Show()
-        Dim minuterie As New Timer With {.Interval = 50}
-        AddHandler minuterie.Tick, Sub()
-                                       If Formulaires.Dlg_NewPass.Visible Then Formulaires.Dlg_NewPass.Cancel_Button.PerformClick()
-                                   End Sub
-        minuterie.Start()
-        Formulaires.Form1.DéfinirMotDePasseToolStripMenuItem.PerformClick()
-        minuterie.Dispose()
+        Pendant(Sub() Formulaires.Form1.DéfinirMotDePasseToolStripMenuItem.PerformClick(),
+                Sub() If Formulaires.Dlg_NewPass.Visible Then Formulaires.Dlg_NewPass.Cancel_Button.PerformClick())
         Assert.Equal(DialogResult.Cancel, Formulaires.Dlg_NewPass.DialogResult)
         Assert.False(File.Exists(ModMDP.CheminMDP))
         Formulaires.Form1.Close()
