@@ -6,8 +6,8 @@ Public Class Dlg_NewPass
 
         Dim texteret As String
 
-        ' Two empty fields match, so an empty password gets written.
-        If TxTmdp1.Text = TxTmdp2.Text Then
+        ' Two empty fields are refused: an empty password would protect nothing.
+        If TxTmdp1.Text <> "" And TxTmdp1.Text = TxTmdp2.Text Then
             texteret = EcrireMDP(TxTmdp1.Text)
         Else
             MsgBox("Veuillez saisir deux mots de passe identiques SVP !")

@@ -65,9 +65,11 @@ Public Class MotDePasseTests
         Assert.StartsWith("Il s'agit", Formulaires.Form1.LbLInfoMDP.Text)
     End Sub
 
-    <Fact>
-    Public Sub DeuxSaisiesDifferentes_NEcritRienEtResteOuvert()
-        Dim dlg = Saisir("secret", "autre")
+    <Theory>
+    <InlineData("secret", "autre")>
+    <InlineData("", "")>
+    Public Sub SaisiesRefusees_NEcritRienEtResteOuvert(ByVal mdp1 As String, ByVal mdp2 As String)
+        Dim dlg = Saisir(mdp1, mdp2)
         Assert.False(File.Exists(ModMDP.CheminMDP))
         Assert.Equal(DialogResult.None, dlg.DialogResult)
         VerifierFenetreInchangee()
